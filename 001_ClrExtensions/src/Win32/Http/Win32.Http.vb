@@ -92,4 +92,22 @@ Namespace Win32.Http
         Public ParamDesc As HTTP_SERVICE_CONFIG_URLACL_PARAM
     End Structure
 
+    Public Structure HTTPAPI_VERSION
+        Public HttpApiMajorVersion As UShort
+        Public HttpApiMinorVersion As UShort
+
+        Public Shared ReadOnly HTTPAPI_VERSION_1 As New HTTPAPI_VERSION With {.HttpApiMajorVersion = 1}
+        Public Shared ReadOnly HTTPAPI_VERSION_2 As New HTTPAPI_VERSION With {.HttpApiMajorVersion = 2}
+    End Structure
+
+    Public Structure HTTP_SERVICE_CONFIG_URLACL_KEY
+        <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPWStr)>
+        Public pUrlPrefix As String
+    End Structure
+
+    Public Structure HTTP_SERVICE_CONFIG_URLACL_PARAM
+        <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPWStr)>
+        Public pStringSecurityDescriptor As String
+    End Structure
+
 End Namespace
