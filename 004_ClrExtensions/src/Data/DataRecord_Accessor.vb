@@ -260,6 +260,25 @@ Partial Public Class DataRecord_Accessor
         Return DirectCast(Me.m_privateObject.Invoke("GetValues", params, paramvalues), Integer)
     End Function
     
+    <Global.Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("GetValue@1")>  _
+    Public Function GetValue(ByVal i As Integer) As Object Implements IDataRecord.GetValue
+        Return Me.m_privateObject.Invoke("GetValue", New System.Type() {GetType(Integer)}, New Object() {i})
+    End Function
+    
+    <Global.Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Item@1")>  _
+    Default Public ReadOnly Property Item(ByVal i As Integer) As Object Implements IDataRecord.Item
+        Get
+            Return Me.m_privateObject.Invoke("get_Item", New System.Type() {GetType(Integer)}, New Object() {i})
+        End Get
+    End Property
+    
+    <Global.Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Item@1")>  _
+    Default Public ReadOnly Property Item(ByVal name As String) As Object Implements IDataRecord.Item
+        Get
+            Return Me.m_privateObject.Invoke("get_Item", New System.Type() {GetType(String)}, New Object() {name})
+        End Get
+    End Property
+    
     <Global.Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("IsDBNull@1")>  _
     Public Function IsDBNull(ByVal i As Integer) As Boolean Implements IDataRecord.IsDBNull
         Dim params(0) As System.Type

@@ -55,7 +55,7 @@ Public Class StreamProtector_Accessor
     ''' match the member.
     ''' </summary>
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanRead")> _
-    Public Overrides ReadOnly Property CanRead() As Boolean
+    Public ReadOnly Property CanRead() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanRead@0")> Get
             Dim dummyVariable As Boolean
             ' An upper bound of -1 gives zero-length arrays, which selects the parameterless
@@ -68,7 +68,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanSeek")> _
-    Public Overrides ReadOnly Property CanSeek() As Boolean
+    Public ReadOnly Property CanSeek() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanSeek@0")> Get
             Dim dummyVariable As Boolean
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -79,7 +79,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanWrite")> _
-    Public Overrides ReadOnly Property CanWrite() As Boolean
+    Public ReadOnly Property CanWrite() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanWrite@0")> Get
             Dim dummyVariable As Boolean
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -90,14 +90,14 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Flush@0")> _
-    Public Overrides Sub Flush()
+    Public Sub Flush()
         Dim TypeArgs(-1), Args(-1) As System.Object
         m_privateObject.Invoke("Flush", TypeArgs, Args)
     End Sub
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Length")> _
-    Public Overrides ReadOnly Property Length() As Long
+    Public ReadOnly Property Length() As Long
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Length@0")> Get
             Dim dummyVariable As Long
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -108,7 +108,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Position")> _
-    Public Overrides Property Position() As Long
+    Public Property Position() As Long
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Position@0")> Get
             Dim dummyVariable As Long
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -125,7 +125,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Read@3")> _
-    Public Overrides Function Read(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer) As Integer
+    Public Function Read(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer) As Integer
         Dim dummyVariable As Integer
         ' TypeArgs and Args are matched by position. Their order must follow the target's
         ' parameter list, or the wrong overload is chosen or none is found.
@@ -144,7 +144,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Seek@2")> _
-    Public Overrides Function Seek(ByVal offset As Long, ByVal origin As System.IO.SeekOrigin) As Long
+    Public Function Seek(ByVal offset As Long, ByVal origin As System.IO.SeekOrigin) As Long
         Dim dummyVariable As Long
         Dim TypeArgs(1), Args(1) As System.Object
         TypeArgs(0) = GetType(Long)
@@ -157,7 +157,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("SetLength@1")> _
-    Public Overrides Sub SetLength(ByVal value As Long)
+    Public Sub SetLength(ByVal value As Long)
         Dim TypeArgs(0), Args(0) As System.Object
         TypeArgs(0) = GetType(Long)
         Args(0) = value
@@ -166,7 +166,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Write@3")> _
-    Public Overrides Sub Write(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer)
+    Public Sub Write(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer)
         Dim TypeArgs(2), Args(2) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
@@ -179,7 +179,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("BeginRead@5")> _
-    Public Overrides Function BeginRead(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
+    Public Function BeginRead(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
         Dim dummyVariable As System.IAsyncResult
         Dim TypeArgs(4), Args(4) As System.Object
         TypeArgs(0) = GetType(Byte())
@@ -204,7 +204,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("BeginWrite@5")> _
-    Public Overrides Function BeginWrite(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
+    Public Function BeginWrite(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
         Dim dummyVariable As System.IAsyncResult
         Dim TypeArgs(4), Args(4) As System.Object
         TypeArgs(0) = GetType(Byte())
@@ -228,7 +228,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanTimeout")> _
-    Public Overrides ReadOnly Property CanTimeout() As Boolean
+    Public ReadOnly Property CanTimeout() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanTimeout@0")> Get
             Dim dummyVariable As Boolean
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -239,14 +239,14 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Close@0")> _
-    Public Overrides Sub Close()
+    Public Sub Close()
         Dim TypeArgs(-1), Args(-1) As System.Object
         m_privateObject.Invoke("Close", TypeArgs, Args)
     End Sub
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CreateObjRef@1")> _
-    Public Overrides Function CreateObjRef(ByVal requestedType As System.Type) As System.Runtime.Remoting.ObjRef
+    Public Function CreateObjRef(ByVal requestedType As System.Type) As System.Runtime.Remoting.ObjRef
         Dim dummyVariable As System.Runtime.Remoting.ObjRef
         Dim TypeArgs(0), Args(0) As System.Object
         TypeArgs(0) = GetType(System.Type)
@@ -257,7 +257,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("EndRead@1")> _
-    Public Overrides Function EndRead(ByVal asyncResult As System.IAsyncResult) As Integer
+    Public Function EndRead(ByVal asyncResult As System.IAsyncResult) As Integer
         Dim dummyVariable As Integer
         Dim TypeArgs(0), Args(0) As System.Object
         TypeArgs(0) = GetType(System.IAsyncResult)
@@ -268,7 +268,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("EndWrite@1")> _
-    Public Overrides Sub EndWrite(ByVal asyncResult As System.IAsyncResult)
+    Public Sub EndWrite(ByVal asyncResult As System.IAsyncResult)
         Dim TypeArgs(0), Args(0) As System.Object
         TypeArgs(0) = GetType(System.IAsyncResult)
         Args(0) = asyncResult
@@ -277,7 +277,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ReadByte@0")> _
-    Public Overrides Function ReadByte() As Integer
+    Public Function ReadByte() As Integer
         Dim dummyVariable As Integer
         Dim TypeArgs(-1), Args(-1) As System.Object
         dummyVariable = CType(m_privateObject.Invoke("ReadByte", TypeArgs, Args), Integer)
@@ -286,7 +286,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ReadTimeout")> _
-    Public Overrides Property ReadTimeout() As Integer
+    Public Property ReadTimeout() As Integer
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_ReadTimeout@0")> Get
             Dim dummyVariable As Integer
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -303,7 +303,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("WriteByte@1")> _
-    Public Overrides Sub WriteByte(ByVal value As Byte)
+    Public Sub WriteByte(ByVal value As Byte)
         Dim TypeArgs(0), Args(0) As System.Object
         TypeArgs(0) = GetType(Byte)
         Args(0) = value
@@ -312,7 +312,7 @@ Public Class StreamProtector_Accessor
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("WriteTimeout")> _
-    Public Overrides Property WriteTimeout() As Integer
+    Public Property WriteTimeout() As Integer
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_WriteTimeout@0")> Get
             Dim dummyVariable As Integer
             Dim TypeArgs(-1), Args(-1) As System.Object
@@ -333,7 +333,7 @@ Public Class StreamProtector_Accessor
     ''' Dispose(Boolean).
     ''' </summary>
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Dispose@1")> _
-    Public Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+    Public Overloads Sub Dispose(ByVal disposing As Boolean)
         Dim TypeArgs(0), Args(0) As System.Object
         TypeArgs(0) = GetType(Boolean)
         Args(0) = disposing
