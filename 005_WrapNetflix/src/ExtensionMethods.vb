@@ -17,6 +17,21 @@ Public Module ExtensionMethods
 
     End Function
 
+    ''' <summary>
+    ''' The inverse of RatingString: Nothing or "no_opinion" gives None, "not_interested"
+    ''' NotInterested, and a number the star rating of that value.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension()> _
+    Public Function RatingEnum(ByVal value As String) As Rating
+
+        Select Case value
+            Case Nothing, "no_opinion" : Return Rating.None
+            Case "not_interested" : Return Rating.NotInterested
+        End Select
+        Return CInt(value)
+
+    End Function
+
     <System.Runtime.CompilerServices.Extension()> _
     Public Function ToQueryParameter(ByVal value As TitleExpansions) As QueryParameter
 
@@ -39,7 +54,7 @@ Public Module ExtensionMethods
 
         ' Example: Synopsis Or Cast (9) gives "synopsis,cast". URL encoding is needed for the
         ' names that contain spaces.
-        If (expansions.Count > 0) Then Return New QueryParameter("expand", expansions.Join(","), UrlEncodingMethod.UrlEncode)
+        If (expansions.Count > 0) Then Return New QueryParameter("expand", expansions.Join(","), UrlEncodingMethod.Clr)
 
         ' None, or bits with no name here, give Nothing, so callers must handle a missing
         ' parameter.
