@@ -41,7 +41,7 @@ Namespace Data
             Dim value = DirectCast(m_Data(i), Byte())
             If buffer Is Nothing Then Return value.Length
             Dim count = CInt(Math.Max(0, Math.Min(length, value.Length - fieldOffset)))
-            Array.Copy(value, fieldOffset, buffer, bufferoffset, count)
+            If count > 0 Then Array.Copy(value, fieldOffset, buffer, bufferoffset, count)
             Return count
         End Function
 
@@ -58,7 +58,7 @@ Namespace Data
             If TypeOf m_Data(i) Is String Then value = DirectCast(m_Data(i), String).ToCharArray Else value = DirectCast(m_Data(i), Char())
             If buffer Is Nothing Then Return value.Length
             Dim count = CInt(Math.Max(0, Math.Min(length, value.Length - fieldoffset)))
-            Array.Copy(value, fieldoffset, buffer, bufferoffset, count)
+            If count > 0 Then Array.Copy(value, fieldoffset, buffer, bufferoffset, count)
             Return count
         End Function
 
