@@ -54,7 +54,7 @@ Public Module ExtensionMethods
 
         ' Example: Synopsis Or Cast (9) gives "synopsis,cast". URL encoding is needed for the
         ' names that contain spaces.
-        If (expansions.Count > 0) Then Return New QueryParameter("expand", expansions.Join(","), UrlEncodingMethod.Clr)
+        If (expansions.Count > 0) Then Return New QueryParameter("expand", expansions.Join(","), UrlEncodingMethod.UrlEncode)
 
         ' None, or bits with no name here, give Nothing, so callers must handle a missing
         ' parameter.
