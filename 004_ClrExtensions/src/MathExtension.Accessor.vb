@@ -44,7 +44,7 @@ Partial Public Class MathExtension_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Primes@0")> _
     Public Shared Function Primes() As System.Collections.Generic.IEnumerable(Of Integer)
         Dim dummyVariable As System.Collections.Generic.IEnumerable(Of Integer)
-        Dim TypeArgs(-1), Args(-1) As System.Object
+        Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
         dummyVariable = CType(m_privateType.InvokeStatic("Primes", TypeArgs, Args), System.Collections.Generic.IEnumerable(Of Integer))
         Return dummyVariable
     End Function
@@ -97,7 +97,7 @@ Partial Public Class MathExtension_Accessor
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("GetEnumerator@0")> _
         Public Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of Integer) Implements System.Collections.Generic.IEnumerable(Of Integer).GetEnumerator
             Dim dummyVariable As System.Collections.Generic.IEnumerator(Of Integer)
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("GetEnumerator", TypeArgs, Args), System.Collections.Generic.IEnumerator(Of Integer))
             Return dummyVariable
         End Function
@@ -110,7 +110,7 @@ Partial Public Class MathExtension_Accessor
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("GetEnumerator1@0")> _
         Public Function GetEnumerator1() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
             Dim dummyVariable As System.Collections.IEnumerator
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("GetEnumerator1", TypeArgs, Args), System.Collections.IEnumerator)
             Return dummyVariable
         End Function
@@ -162,7 +162,7 @@ Partial Public Class MathExtension_Accessor
         Public ReadOnly Property Current() As Integer Implements System.Collections.Generic.IEnumerator(Of Integer).Current
             <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Current@0")> Get
                 Dim dummyVariable As Integer
-                Dim TypeArgs(-1), Args(-1) As System.Object
+                Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
                 dummyVariable = CType(m_privateObject.Invoke("get_Current", TypeArgs, Args), Integer)
                 Return dummyVariable
             End Get
@@ -176,7 +176,7 @@ Partial Public Class MathExtension_Accessor
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("MoveNext@0")> _
         Public Function MoveNext() As Boolean Implements System.Collections.IEnumerator.MoveNext
             Dim dummyVariable As Boolean
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("MoveNext", TypeArgs, Args), Boolean)
             Return dummyVariable
         End Function
@@ -184,7 +184,7 @@ Partial Public Class MathExtension_Accessor
 
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Reset@0")> _
         Public Sub Reset() Implements System.Collections.IEnumerator.Reset
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             m_privateObject.Invoke("Reset", TypeArgs, Args)
         End Sub
 
@@ -194,7 +194,7 @@ Partial Public Class MathExtension_Accessor
         ''' </summary>
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Dispose@0")> _
         Public Sub Dispose() Implements System.IDisposable.Dispose
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             m_privateObject.Invoke("Dispose", TypeArgs, Args)
         End Sub
 
