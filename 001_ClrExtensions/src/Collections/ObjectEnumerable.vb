@@ -1,4 +1,4 @@
-Namespace ClrExtensions.Collections
+Namespace Collections
 
 ''' <summary>
 ''' Wrapper for objects implementing ITypedEnumerator, for use with
