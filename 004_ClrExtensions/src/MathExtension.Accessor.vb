@@ -168,12 +168,6 @@ Partial Public Class MathExtension_Accessor
             End Get
         End Property
 
-        Public ReadOnly Property Current1() As Object Implements System.Collections.IEnumerator.Current
-            Get
-                Return Me.Current
-            End Get
-        End Property
-
 
         ''' <summary>
         ''' MoveNext advances the sequence. Its result comes straight from the target, with nothing

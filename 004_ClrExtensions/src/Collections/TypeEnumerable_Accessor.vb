@@ -200,21 +200,6 @@ Partial Public Class TypeEnumerator_Accessor(Of T)
 #End Region
     
     
-#Region "Current Property"
-    <ShadowingAttribute("get_Current@0")> _
-    Public ReadOnly Property Current As T Implements System.Collections.Generic.IEnumerator(Of T).Current
-    Get
-        Return CType(Me.m_privateObject.Invoke("get_Current", New Type() {}, New Object() {}), T)
-    End Get
-    End Property
-
-    Public ReadOnly Property Current1 As Object Implements System.Collections.IEnumerator.Current
-    Get
-        Return Me.Current
-    End Get
-    End Property
-#End Region
-
 #Region "m_Source Property"
     <ShadowingAttribute("m_Source")> _
     Public Property m_Source As System.Collections.IEnumerator
