@@ -125,7 +125,7 @@ Public Class MyProject_Accessor
         Get
             ' Read with GetStaticField, so no MyProject instance is needed.
             Dim fieldValue As Object = MyProject_Accessor.m_privateType.GetStaticField("m_ComputerObjectProvider")
-            Dim fieldType As System.Type = GetType(MyProject.ThreadSafeObjectProvider(Of MyComputer))
+            Dim fieldType As System.Type = GetType(ThreadSafeObjectProvider(Of MyComputer_Accessor))
             If fieldType.IsSubclassOf(GetType(BaseShadow)) Then
                 Dim attachMethod As System.Reflection.MethodInfo = fieldType.GetMethod("AttachShadow")
                 Dim attachArgs(0) As Object
@@ -140,7 +140,7 @@ Public Class MyProject_Accessor
         Get
             ' Read as a static field, like the computer provider above.
             Dim fieldValue As Object = MyProject_Accessor.m_privateType.GetStaticField("m_AppObjectProvider")
-            Dim fieldType As System.Type = GetType(MyProject.ThreadSafeObjectProvider(Of MyApplication))
+            Dim fieldType As System.Type = GetType(ThreadSafeObjectProvider(Of MyApplication_Accessor))
             If fieldType.IsSubclassOf(GetType(BaseShadow)) Then
                 Dim attachMethod As System.Reflection.MethodInfo = fieldType.GetMethod("AttachShadow")
                 Dim attachArgs(0) As Object
@@ -156,7 +156,7 @@ Public Class MyProject_Accessor
             ' Read as a static field. User is a public type, so the provider is closed over it
             ' directly.
             Dim fieldValue As Object = MyProject_Accessor.m_privateType.GetStaticField("m_UserObjectProvider")
-            Dim fieldType As System.Type = GetType(MyProject.ThreadSafeObjectProvider(Of Global.Microsoft.VisualBasic.ApplicationServices.User))
+            Dim fieldType As System.Type = GetType(ThreadSafeObjectProvider(Of Global.Microsoft.VisualBasic.ApplicationServices.User))
             If fieldType.IsSubclassOf(GetType(BaseShadow)) Then
                 Dim attachMethod As System.Reflection.MethodInfo = fieldType.GetMethod("AttachShadow")
                 Dim attachArgs(0) As Object
@@ -171,7 +171,7 @@ Public Class MyProject_Accessor
         Get
             ' Read as a static field, like the other providers.
             Dim fieldValue As Object = MyProject_Accessor.m_privateType.GetStaticField("m_MyWebServicesObjectProvider")
-            Dim fieldType As System.Type = GetType(MyProject.ThreadSafeObjectProvider(Of MyProject.MyWebServices))
+            Dim fieldType As System.Type = GetType(ThreadSafeObjectProvider(Of MyWebServices))
             If fieldType.IsSubclassOf(GetType(BaseShadow)) Then
                 Dim attachMethod As System.Reflection.MethodInfo = fieldType.GetMethod("AttachShadow")
                 Dim attachArgs(0) As Object
