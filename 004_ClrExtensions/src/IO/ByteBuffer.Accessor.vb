@@ -60,7 +60,7 @@ Public Class StreamProtector_Accessor
             Dim dummyVariable As Boolean
             ' An upper bound of -1 gives zero-length arrays, which selects the parameterless
             ' overload.
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_CanRead", TypeArgs, Args), Boolean)
             Return dummyVariable
         End Get
@@ -71,7 +71,7 @@ Public Class StreamProtector_Accessor
     Public ReadOnly Property CanSeek() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanSeek@0")> Get
             Dim dummyVariable As Boolean
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_CanSeek", TypeArgs, Args), Boolean)
             Return dummyVariable
         End Get
@@ -82,7 +82,7 @@ Public Class StreamProtector_Accessor
     Public ReadOnly Property CanWrite() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanWrite@0")> Get
             Dim dummyVariable As Boolean
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_CanWrite", TypeArgs, Args), Boolean)
             Return dummyVariable
         End Get
@@ -91,7 +91,7 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Flush@0")> _
     Public Sub Flush()
-        Dim TypeArgs(-1), Args(-1) As System.Object
+        Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
         m_privateObject.Invoke("Flush", TypeArgs, Args)
     End Sub
 
@@ -100,7 +100,7 @@ Public Class StreamProtector_Accessor
     Public ReadOnly Property Length() As Long
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Length@0")> Get
             Dim dummyVariable As Long
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_Length", TypeArgs, Args), Long)
             Return dummyVariable
         End Get
@@ -111,12 +111,12 @@ Public Class StreamProtector_Accessor
     Public Property Position() As Long
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Position@0")> Get
             Dim dummyVariable As Long
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_Position", TypeArgs, Args), Long)
             Return dummyVariable
         End Get
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("set_Position@1")> Set(ByVal value As Long)
-            Dim TypeArgs(0), Args(0) As System.Object
+            Dim TypeArgs(0) As System.Type, Args(0) As System.Object
             TypeArgs(0) = GetType(Long)
             Args(0) = value
             m_privateObject.Invoke("set_Position", TypeArgs, Args)
@@ -129,7 +129,7 @@ Public Class StreamProtector_Accessor
         Dim dummyVariable As Integer
         ' TypeArgs and Args are matched by position. Their order must follow the target's
         ' parameter list, or the wrong overload is chosen or none is found.
-        Dim TypeArgs(2), Args(2) As System.Object
+        Dim TypeArgs(2) As System.Type, Args(2) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
         TypeArgs(2) = GetType(Integer)
@@ -146,7 +146,7 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Seek@2")> _
     Public Function Seek(ByVal offset As Long, ByVal origin As System.IO.SeekOrigin) As Long
         Dim dummyVariable As Long
-        Dim TypeArgs(1), Args(1) As System.Object
+        Dim TypeArgs(1) As System.Type, Args(1) As System.Object
         TypeArgs(0) = GetType(Long)
         TypeArgs(1) = GetType(System.IO.SeekOrigin)
         Args(0) = offset
@@ -158,7 +158,7 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("SetLength@1")> _
     Public Sub SetLength(ByVal value As Long)
-        Dim TypeArgs(0), Args(0) As System.Object
+        Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(Long)
         Args(0) = value
         m_privateObject.Invoke("SetLength", TypeArgs, Args)
@@ -167,7 +167,7 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Write@3")> _
     Public Sub Write(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer)
-        Dim TypeArgs(2), Args(2) As System.Object
+        Dim TypeArgs(2) As System.Type, Args(2) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
         TypeArgs(2) = GetType(Integer)
@@ -181,7 +181,7 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("BeginRead@5")> _
     Public Function BeginRead(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
         Dim dummyVariable As System.IAsyncResult
-        Dim TypeArgs(4), Args(4) As System.Object
+        Dim TypeArgs(4) As System.Type, Args(4) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
         TypeArgs(2) = GetType(Integer)
@@ -206,7 +206,7 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("BeginWrite@5")> _
     Public Function BeginWrite(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
         Dim dummyVariable As System.IAsyncResult
-        Dim TypeArgs(4), Args(4) As System.Object
+        Dim TypeArgs(4) As System.Type, Args(4) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
         TypeArgs(2) = GetType(Integer)
@@ -231,7 +231,7 @@ Public Class StreamProtector_Accessor
     Public ReadOnly Property CanTimeout() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanTimeout@0")> Get
             Dim dummyVariable As Boolean
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_CanTimeout", TypeArgs, Args), Boolean)
             Return dummyVariable
         End Get
@@ -240,7 +240,7 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Close@0")> _
     Public Sub Close()
-        Dim TypeArgs(-1), Args(-1) As System.Object
+        Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
         m_privateObject.Invoke("Close", TypeArgs, Args)
     End Sub
 
@@ -248,7 +248,7 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CreateObjRef@1")> _
     Public Function CreateObjRef(ByVal requestedType As System.Type) As System.Runtime.Remoting.ObjRef
         Dim dummyVariable As System.Runtime.Remoting.ObjRef
-        Dim TypeArgs(0), Args(0) As System.Object
+        Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(System.Type)
         Args(0) = requestedType
         dummyVariable = CType(m_privateObject.Invoke("CreateObjRef", TypeArgs, Args), System.Runtime.Remoting.ObjRef)
@@ -259,7 +259,7 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("EndRead@1")> _
     Public Function EndRead(ByVal asyncResult As System.IAsyncResult) As Integer
         Dim dummyVariable As Integer
-        Dim TypeArgs(0), Args(0) As System.Object
+        Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(System.IAsyncResult)
         Args(0) = asyncResult
         dummyVariable = CType(m_privateObject.Invoke("EndRead", TypeArgs, Args), Integer)
@@ -269,7 +269,7 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("EndWrite@1")> _
     Public Sub EndWrite(ByVal asyncResult As System.IAsyncResult)
-        Dim TypeArgs(0), Args(0) As System.Object
+        Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(System.IAsyncResult)
         Args(0) = asyncResult
         m_privateObject.Invoke("EndWrite", TypeArgs, Args)
@@ -279,7 +279,7 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ReadByte@0")> _
     Public Function ReadByte() As Integer
         Dim dummyVariable As Integer
-        Dim TypeArgs(-1), Args(-1) As System.Object
+        Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
         dummyVariable = CType(m_privateObject.Invoke("ReadByte", TypeArgs, Args), Integer)
         Return dummyVariable
     End Function
@@ -289,12 +289,12 @@ Public Class StreamProtector_Accessor
     Public Property ReadTimeout() As Integer
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_ReadTimeout@0")> Get
             Dim dummyVariable As Integer
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_ReadTimeout", TypeArgs, Args), Integer)
             Return dummyVariable
         End Get
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("set_ReadTimeout@1")> Set(ByVal value As Integer)
-            Dim TypeArgs(0), Args(0) As System.Object
+            Dim TypeArgs(0) As System.Type, Args(0) As System.Object
             TypeArgs(0) = GetType(Integer)
             Args(0) = value
             m_privateObject.Invoke("set_ReadTimeout", TypeArgs, Args)
@@ -304,7 +304,7 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("WriteByte@1")> _
     Public Sub WriteByte(ByVal value As Byte)
-        Dim TypeArgs(0), Args(0) As System.Object
+        Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(Byte)
         Args(0) = value
         m_privateObject.Invoke("WriteByte", TypeArgs, Args)
@@ -315,12 +315,12 @@ Public Class StreamProtector_Accessor
     Public Property WriteTimeout() As Integer
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_WriteTimeout@0")> Get
             Dim dummyVariable As Integer
-            Dim TypeArgs(-1), Args(-1) As System.Object
+            Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
             dummyVariable = CType(m_privateObject.Invoke("get_WriteTimeout", TypeArgs, Args), Integer)
             Return dummyVariable
         End Get
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("set_WriteTimeout@1")> Set(ByVal value As Integer)
-            Dim TypeArgs(0), Args(0) As System.Object
+            Dim TypeArgs(0) As System.Type, Args(0) As System.Object
             TypeArgs(0) = GetType(Integer)
             Args(0) = value
             m_privateObject.Invoke("set_WriteTimeout", TypeArgs, Args)
@@ -334,7 +334,7 @@ Public Class StreamProtector_Accessor
     ''' </summary>
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Dispose@1")> _
     Public Overloads Sub Dispose(ByVal disposing As Boolean)
-        Dim TypeArgs(0), Args(0) As System.Object
+        Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(Boolean)
         Args(0) = disposing
         m_privateObject.Invoke("Dispose", TypeArgs, Args)
