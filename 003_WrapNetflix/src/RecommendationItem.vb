@@ -3,25 +3,13 @@ Option Infer Off
 Option Strict On
 
 ''' <summary>
-''' A title recommended to a user. Like IndexEntry, Title is the text of the title element.
+''' A title recommended to a user; it reads its id and title as IndexEntry does.
 ''' </summary>
 Public Class RecommendationItem
-  Inherits NetflixResource
+  Inherits IndexEntry
 
   Public Sub New(ByVal connection As NetflixConnection, ByVal source As XElement)
     MyBase.New(connection, source)
   End Sub
-
-  Public Overrides ReadOnly Property Title() As String
-    Get
-      Return Source.<title>.Value
-    End Get
-  End Property
-
-  Public Overrides ReadOnly Property Id() As String
-    Get
-      Return Source.<id>.Value
-    End Get
-  End Property
 
 End Class
