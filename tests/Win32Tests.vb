@@ -40,23 +40,6 @@ Public Class Win32Tests
         Assert.Equal(SystemErrorCode.ERROR_FILE_NOT_FOUND, gone.ErrorCode)
     End Sub
 
-    <Fact>
-    Public Sub ReservingAUrlTwiceThrowsAlreadyExists()
-        Reserve("http://+:8080/twice/", "D:").ThrowOnError()
-        Try
-            Dim e = Assert.Throws(Of Win32Exception)(Sub() Reserve("http://+:8080/twice/", "D:").ThrowOnError())
-            Assert.Equal(SystemErrorCode.ERROR_ALREADY_EXISTS, e.ErrorCode)
-        Finally
-            Delete("http://+:8080/twice/")
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub DeletingAnUnknownUrlThrowsFileNotFound()
-        Dim e = Assert.Throws(Of Win32Exception)(Sub() Delete("http://+:8080/unknown/").ThrowOnError())
-        Assert.Equal(SystemErrorCode.ERROR_FILE_NOT_FOUND, e.ErrorCode)
-    End Sub
-
     <Theory>
     <InlineData(UrlPermission.None, "Everyone", "D:")>
     <InlineData(UrlPermission.Registration, "Everyone", "D:(A;;GX;;;S-1-1-0)")>

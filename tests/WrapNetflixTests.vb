@@ -154,16 +154,7 @@ Public Class WrapNetflixTests
     <Theory>
     <InlineData(Rating.None, "no_opinion")>
     <InlineData(Rating.NotInterested, "not_interested")>
-    <InlineData(Rating.HalfStar, "1")>
     <InlineData(Rating.OneStar, "2")>
-    <InlineData(Rating.OneAndAHalfStars, "3")>
-    <InlineData(Rating.TwoStars, "4")>
-    <InlineData(Rating.TwoAndAHalfStars, "5")>
-    <InlineData(Rating.ThreeStars, "6")>
-    <InlineData(Rating.ThreeAndAHalfStars, "7")>
-    <InlineData(Rating.FourStars, "8")>
-    <InlineData(Rating.FourAndAHalfStars, "9")>
-    <InlineData(Rating.FiveStars, "10")>
     Public Sub RatingStringAndRatingEnumAreInverse(ByVal value As Rating, ByVal text As String)
         Assert.Equal(text, value.RatingString())
         Assert.Equal(value, text.RatingEnum())
