@@ -49,11 +49,7 @@ Public Module DecimalExtension
     <Extension()>
     Public Function StandardDeviation(ByVal source As IList(Of Decimal)) As Decimal
         Dim mean = source.Sum / source.Count
-        Dim sum = 0D
-        For Each value In source
-            sum += (value - mean) * (value - mean)
-        Next
-        Return CDec(Math.Sqrt(CDbl(sum / source.Count)))
+        Return source.Select(Function(value) value - mean).ToList.RootMeanSquare
     End Function
 
     ''' <summary>

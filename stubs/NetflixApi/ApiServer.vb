@@ -121,11 +121,12 @@ Public Class ApiServer
     Private Function Search(ByVal term As String, ByVal startIndex As Integer, ByVal maxResults As Integer) As XElement
         Dim matches As List(Of XElement) = m_Titles.Where(
             Function(t) t.Element("title").@regular.IndexOf(term, StringComparison.OrdinalIgnoreCase) >= 0).ToList()
+        Dim pageSize As Integer = Math.Min(maxResults, MaxResultsAllowed)
         Return New XElement("catalog_titles",
                             New XElement("number_of_results", matches.Count),
                             New XElement("start_index", startIndex),
-                            New XElement("results_per_page", Math.Min(maxResults, MaxResultsAllowed)),
-                            matches.Skip(startIndex).Take(Math.Min(maxResults, MaxResultsAllowed)))
+                            New XElement("results_per_page", pageSize),
+                            matches.Skip(startIndex).Take(pageSize))
     End Function
 
     ''' <summary>

@@ -38,11 +38,7 @@ Namespace Data
         ''' </summary>
         ''' <returns>the number of bytes copied, or the field's length when buffer is Nothing</returns>
         Public Function GetBytes(ByVal i As Integer, ByVal fieldOffset As Long, ByVal buffer() As Byte, ByVal bufferoffset As Integer, ByVal length As Integer) As Long Implements IDataRecord.GetBytes
-            Dim value = DirectCast(m_Data(i), Byte())
-            If buffer Is Nothing Then Return value.Length
-            Dim count = CInt(Math.Max(0, Math.Min(length, value.Length - fieldOffset)))
-            If count > 0 Then Array.Copy(value, fieldOffset, buffer, bufferoffset, count)
-            Return count
+            Return CopyField(DirectCast(m_Data(i), Byte()), fieldOffset, buffer, bufferoffset, length)
         End Function
 
         Public Function GetChar(ByVal i As Integer) As Char Implements IDataRecord.GetChar
@@ -56,9 +52,16 @@ Namespace Data
         Public Function GetChars(ByVal i As Integer, ByVal fieldoffset As Long, ByVal buffer() As Char, ByVal bufferoffset As Integer, ByVal length As Integer) As Long Implements IDataRecord.GetChars
             Dim value As Char()
             If TypeOf m_Data(i) Is String Then value = DirectCast(m_Data(i), String).ToCharArray Else value = DirectCast(m_Data(i), Char())
+            Return CopyField(value, fieldoffset, buffer, bufferoffset, length)
+        End Function
+
+        ''' <summary>
+        ''' What GetBytes and GetChars do with the field's value once they have it as an array
+        ''' </summary>
+        Private Shared Function CopyField(Of T)(ByVal value() As T, ByVal fieldOffset As Long, ByVal buffer() As T, ByVal bufferoffset As Integer, ByVal length As Integer) As Long
             If buffer Is Nothing Then Return value.Length
-            Dim count = CInt(Math.Max(0, Math.Min(length, value.Length - fieldoffset)))
-            If count > 0 Then Array.Copy(value, fieldoffset, buffer, bufferoffset, count)
+            Dim count = CInt(Math.Max(0, Math.Min(length, value.Length - fieldOffset)))
+            If count > 0 Then Array.Copy(value, fieldOffset, buffer, bufferoffset, count)
             Return count
         End Function
 
