@@ -95,6 +95,7 @@ Public Class TypesDataTests
             Throw New InvalidOperationException("outer", New ArgumentException("inner"))
         Catch ex As Exception
             ex.Data("order") = 42
+            ex.Data("version") = New Version(1, 2)
             caught = ex
         End Try
 
@@ -103,6 +104,7 @@ Public Class TypesDataTests
         Dim inner = text.IndexOf("System.ArgumentException: inner")
         Assert.True(outer >= 0 AndAlso inner > outer, text)
         Assert.Contains("Data: order = 42", text)
+        Assert.Contains("Data: version = 1.2", text)
         Assert.Contains(NameOf(ToStringDetailedShowsANestedExceptionInFull), text)
     End Sub
 

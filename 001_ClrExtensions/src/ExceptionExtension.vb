@@ -15,7 +15,7 @@ Public Module ExceptionExtension
             result.AppendLine(current.GetType.FullName & ": " & current.Message)
             If current.Source IsNot Nothing Then result.AppendLine("Source: " & current.Source)
             For Each entry As DictionaryEntry In current.Data
-                result.AppendLine("Data: " & CStr(entry.Key) & " = " & CStr(entry.Value))
+                result.AppendLine(String.Format("Data: {0} = {1}", entry.Key, entry.Value))
             Next
             If TypeOf current Is SqlException Then result.Append(SqlExceptionDetails(DirectCast(current, SqlException)))
             If current.StackTrace IsNot Nothing Then result.AppendLine(current.StackTrace)
