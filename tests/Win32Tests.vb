@@ -45,6 +45,7 @@ Public Class Win32Tests
     <InlineData(UrlPermission.Registration, "Everyone", "D:(A;;GX;;;S-1-1-0)")>
     <InlineData(UrlPermission.Delegation, "NT AUTHORITY\NETWORK SERVICE", "D:(A;;GW;;;S-1-5-20)")>
     <InlineData(UrlPermission.All, "BUILTIN\Users", "D:(A;;GA;;;S-1-5-32-545)")>
+    <InlineData(UrlPermission.Registration Or UrlPermission.Delegation, "Everyone", "D:(A;;GA;;;S-1-1-0)")>
     Public Sub ToSddlGrantsTheAccountItsPermission(permission As UrlPermission, account As String, expected As String)
         Assert.Equal(expected, New UrlAcl("http://+:80/", account, permission).ToSddl())
     End Sub

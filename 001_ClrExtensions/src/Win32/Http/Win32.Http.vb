@@ -53,7 +53,7 @@ Namespace Win32.Http
         ''' <summary>
         ''' Registration and delegation of addresses.
         ''' </summary>
-        All = 4
+        All = Registration Or Delegation
     End Enum
 
     ''' <summary>
