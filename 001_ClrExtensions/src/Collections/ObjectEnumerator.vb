@@ -23,6 +23,10 @@ Partial Friend Class ObjectEnumerator
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         ' The flag makes every Dispose call after the first do nothing.
         If Not m_Disposed Then
+            If disposing Then
+                Dim sourceDisposable As IDisposable = TryCast(m_Source, IDisposable)
+                If sourceDisposable IsNot Nothing Then sourceDisposable.Dispose()
+            End If
             m_Disposed = True
         End If
 
