@@ -136,8 +136,8 @@ Public Class CatalogTitle
 
     Public ReadOnly Property AverageRating() As Decimal
         Get
-            ' The text is converted to Decimal implicitly, so non-numeric text throws.
-            Return Source.<average_rating>.Value
+            ' The text is read as an XML decimal (dot separator, any locale), so non-numeric text throws.
+            Return CType(Source.<average_rating>.FirstOrDefault(), Decimal?).GetValueOrDefault()
         End Get
     End Property
 
