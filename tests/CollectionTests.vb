@@ -108,6 +108,27 @@ Public Class CollectionTests
         Assert.Equal({1, 2, 3}, list.ToIEnumerable(Of Integer)().OrderBy(Function(i) i))
     End Sub
 
+    Private Shared Iterator Function TwoItems(ByVal released As List(Of String)) As IEnumerable
+        Try
+            Yield 1
+            Yield 2
+        Finally
+            released.Add("released")
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub ToIEnumerableReleasesTheSourceWhenALoopStopsEarly()
+        Dim released As New List(Of String)
+        For Each item In TwoItems(released).ToIEnumerable()
+            Exit For
+        Next
+        For Each item In TwoItems(released).ToIEnumerable(Of Integer)()
+            Exit For
+        Next
+        Assert.Equal({"released", "released"}, released)
+    End Sub
+
     <Theory>
     <InlineData(0)>
     <InlineData(3)>

@@ -67,6 +67,10 @@ Friend Class TypeEnumerator(Of T)
 
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         If Not m_Disposed Then
+            If disposing Then
+                Dim sourceDisposable As IDisposable = TryCast(m_Source, IDisposable)
+                If sourceDisposable IsNot Nothing Then sourceDisposable.Dispose()
+            End If
             m_Disposed = True
         End If
 
