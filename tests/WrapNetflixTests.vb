@@ -75,6 +75,17 @@ Public Class WrapNetflixTests
     End Sub
 
     <Fact>
+    Public Sub AverageRatingReadsTheServiceDecimalUnderACommaCulture()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Assert.Equal(3.6D, m_Catalog.GetTitle(Titles & "movies/60000001").AverageRating)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub GetTitleOfASeasonReadsItsSeries()
         Dim season = m_Catalog.GetTitle(Titles & "series/60000010/seasons/60000011")
         Assert.Equal("Season 1", season.ShortTitle)

@@ -355,9 +355,9 @@ Public MustInherit Class CatalogTitle
 
   Public ReadOnly Property AverageRating() As Decimal
     Get
-      ' A missing element converts to 0, so no rating and a zero rating look the same. Non-numeric
-      ' text throws.
-      Return CDec(Source.<average_rating>.Value)
+      ' A missing element converts to 0, so no rating and a zero rating look the same. The text is
+      ' read as an XML decimal (dot separator, any locale), so non-numeric text throws.
+      Return CType(Source.<average_rating>.FirstOrDefault(), Decimal?).GetValueOrDefault()
     End Get
   End Property
 
