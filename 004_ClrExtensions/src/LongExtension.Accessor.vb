@@ -42,12 +42,10 @@ Public Class LongExtension_Accessor
     ''' </summary>
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ToByteSize@1")> _
     Public Shared Function ToByteSize(ByVal bytes As Long) As String
-        Dim dummyVariable As String
         Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(Long)
         Args(0) = bytes
-        dummyVariable = CType(m_privateType.InvokeStatic("ToByteSize", TypeArgs, Args), String)
-        Return dummyVariable
+        Return CType(m_privateType.InvokeStatic("ToByteSize", TypeArgs, Args), String)
     End Function
 
 
@@ -57,12 +55,10 @@ Public Class LongExtension_Accessor
     ''' </summary>
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ParseByteSize@1")> _
     Public Shared Function ParseByteSize(ByVal value As String) As Long
-        Dim dummyVariable As Long
         Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(String)
         Args(0) = value
-        dummyVariable = CType(m_privateType.InvokeStatic("ParseByteSize", TypeArgs, Args), Long)
-        Return dummyVariable
+        Return CType(m_privateType.InvokeStatic("ParseByteSize", TypeArgs, Args), Long)
     End Function
 
 

@@ -43,10 +43,8 @@ Partial Public Class MathExtension_Accessor
     ''' </summary>
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Primes@0")> _
     Public Shared Function Primes() As System.Collections.Generic.IEnumerable(Of Integer)
-        Dim dummyVariable As System.Collections.Generic.IEnumerable(Of Integer)
         Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-        dummyVariable = CType(m_privateType.InvokeStatic("Primes", TypeArgs, Args), System.Collections.Generic.IEnumerable(Of Integer))
-        Return dummyVariable
+        Return CType(m_privateType.InvokeStatic("Primes", TypeArgs, Args), System.Collections.Generic.IEnumerable(Of Integer))
     End Function
 
 
@@ -96,10 +94,8 @@ Partial Public Class MathExtension_Accessor
         ''' </summary>
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("GetEnumerator@0")> _
         Public Function GetEnumerator() As System.Collections.Generic.IEnumerator(Of Integer) Implements System.Collections.Generic.IEnumerable(Of Integer).GetEnumerator
-            Dim dummyVariable As System.Collections.Generic.IEnumerator(Of Integer)
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("GetEnumerator", TypeArgs, Args), System.Collections.Generic.IEnumerator(Of Integer))
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("GetEnumerator", TypeArgs, Args), System.Collections.Generic.IEnumerator(Of Integer))
         End Function
 
 
@@ -109,10 +105,8 @@ Partial Public Class MathExtension_Accessor
         ''' </summary>
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("GetEnumerator1@0")> _
         Public Function GetEnumerator1() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-            Dim dummyVariable As System.Collections.IEnumerator
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("GetEnumerator1", TypeArgs, Args), System.Collections.IEnumerator)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("GetEnumerator1", TypeArgs, Args), System.Collections.IEnumerator)
         End Function
 
 
@@ -161,10 +155,8 @@ Partial Public Class MathExtension_Accessor
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Current")> _
         Public ReadOnly Property Current() As Integer Implements System.Collections.Generic.IEnumerator(Of Integer).Current
             <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Current@0")> Get
-                Dim dummyVariable As Integer
                 Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-                dummyVariable = CType(m_privateObject.Invoke("get_Current", TypeArgs, Args), Integer)
-                Return dummyVariable
+                Return CType(m_privateObject.Invoke("get_Current", TypeArgs, Args), Integer)
             End Get
         End Property
 
@@ -175,10 +167,8 @@ Partial Public Class MathExtension_Accessor
         ''' </summary>
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("MoveNext@0")> _
         Public Function MoveNext() As Boolean Implements System.Collections.IEnumerator.MoveNext
-            Dim dummyVariable As Boolean
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("MoveNext", TypeArgs, Args), Boolean)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("MoveNext", TypeArgs, Args), Boolean)
         End Function
 
 

@@ -92,9 +92,8 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         End If
         Dim paramValues As Object() = New Object() {leftValue}
 
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("ContainsLeft", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("ContainsLeft", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
 
     <ShadowingAttribute("ContainsRight@1")> _
@@ -108,9 +107,8 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         End If
         Dim paramValues As Object() = New Object() {rightValue}
 
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("ContainsRight", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("ContainsRight", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
 
     ''' <summary>
@@ -128,9 +126,8 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         End If
         Dim paramValues As Object() = New Object() {leftValue}
 
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("RemoveLeft", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("RemoveLeft", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
 
     <ShadowingAttribute("RemoveRight@1")> _
@@ -144,9 +141,8 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         End If
         Dim paramValues As Object() = New Object() {rightValue}
 
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("RemoveRight", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("RemoveRight", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
 
     <ShadowingAttribute("ToLeftDictionary@0")> _
@@ -157,7 +153,6 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         ' The accessor does not copy the result. Whether it shares state with the target depends
         ' on the target's ToLeftDictionary.
         Dim returnValue_SH As Object = Me.m_privateObject.Invoke("ToLeftDictionary", paramTypes, paramValues)
-        Dim returnValue As Dictionary(Of TLeft, TRight)
 
         Dim origType As Type = GetType(Dictionary(Of TLeft, TRight))
         If (origType.IsSubclassOf(GetType(BaseShadow))) Then
@@ -168,8 +163,7 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
             returnValue_SH = attachMethod.Invoke(Nothing, returnParams)
         End If
 
-        returnValue = CType(returnValue_SH, Dictionary(Of TLeft, TRight))
-        Return returnValue
+        Return CType(returnValue_SH, Dictionary(Of TLeft, TRight))
 
     End Function
 
@@ -179,7 +173,6 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         Dim paramValues As Object() = New Object() {}
 
         Dim returnValue_SH As Object = Me.m_privateObject.Invoke("ToRightDictionary", paramTypes, paramValues)
-        Dim returnValue As Dictionary(Of TRight, TLeft)
 
         Dim origType As Type = GetType(Dictionary(Of TRight, TLeft))
         If (origType.IsSubclassOf(GetType(BaseShadow))) Then
@@ -190,8 +183,7 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
             returnValue_SH = attachMethod.Invoke(Nothing, returnParams)
         End If
 
-        returnValue = CType(returnValue_SH, Dictionary(Of TRight, TLeft))
-        Return returnValue
+        Return CType(returnValue_SH, Dictionary(Of TRight, TLeft))
 
     End Function
 
@@ -210,9 +202,8 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
             Dim paramTypes As Type() = New Type() {}
             Dim paramValues As Object() = New Object() {}
 
-            Dim returnValue As Integer = CType(Me.m_privateObject.Invoke("get_Count", paramTypes, paramValues),  _
+            Return CType(Me.m_privateObject.Invoke("get_Count", paramTypes, paramValues),  _
                 Integer)
-            Return returnValue
         End Get
     End Property
 #End Region
@@ -240,7 +231,6 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         Dim paramValues As Object() = New Object() {}
 
         Dim returnValue_SH As Object = Me.m_privateObject.Invoke("LeftKeys", paramTypes, paramValues)
-        Dim returnValue As Dictionary(Of TLeft, TRight).KeyCollection
         
         Dim origType As Type = GetType(Dictionary(Of TLeft, TRight).KeyCollection)
         If (origType.IsSubclassOf(GetType(BaseShadow))) Then
@@ -251,8 +241,7 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
             returnValue_SH = attachMethod.Invoke(Nothing, returnParams)
         End If
         
-        returnValue = CType(returnValue_SH, Dictionary(Of TLeft, TRight).KeyCollection)
-        Return returnValue
+        Return CType(returnValue_SH, Dictionary(Of TLeft, TRight).KeyCollection)
         
     End Function
 #End Region
@@ -268,7 +257,6 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
         Dim paramValues As Object() = New Object() {}
         
         Dim returnValue_SH As Object = Me.m_privateObject.Invoke("RightKeys", paramTypes, paramValues)
-        Dim returnValue As Dictionary(Of TRight, TLeft).KeyCollection
         
         Dim origType As Type = GetType(Dictionary(Of TRight, TLeft).KeyCollection)
         If (origType.IsSubclassOf(GetType(BaseShadow))) Then
@@ -279,8 +267,7 @@ Public Class TwoWayDictionary_Accessor(Of TLeft, TRight)
             returnValue_SH = attachMethod.Invoke(Nothing, returnParams)
         End If
         
-        returnValue = CType(returnValue_SH, Dictionary(Of TRight, TLeft).KeyCollection)
-        Return returnValue
+        Return CType(returnValue_SH, Dictionary(Of TRight, TLeft).KeyCollection)
         
     End Function
 #End Region

@@ -68,9 +68,8 @@ Public Class Tuple_Accessor(Of TA, TB)
         End If
         Dim paramValues As Object() = New Object() {objValue}
         
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
 
     <ShadowingAttribute("GetHashCode@0")> _
@@ -80,9 +79,8 @@ Public Class Tuple_Accessor(Of TA, TB)
         Dim paramTypes As Type() = New Type() {}
         Dim paramValues As Object() = New Object() {}
         
-        Dim returnValue As Integer = CType(Me.m_privateObject.Invoke("GetHashCode", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("GetHashCode", paramTypes, paramValues),  _
             Integer)
-        Return returnValue
     End Function
 
     <ShadowingAttribute("Equals@1")> _
@@ -98,9 +96,8 @@ Public Class Tuple_Accessor(Of TA, TB)
         End If
         Dim paramValues As Object() = New Object() {otherValue}
         
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
     #End Region
     
@@ -201,9 +198,8 @@ Public Class Tuple_Accessor(Of TA, TB, TC)
         End If
         Dim paramValues As Object() = New Object() {objValue}
         
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
 
     ''' <summary>
@@ -214,9 +210,8 @@ Public Class Tuple_Accessor(Of TA, TB, TC)
         Dim paramTypes As Type() = New Type() {}
         Dim paramValues As Object() = New Object() {}
         
-        Dim returnValue As Integer = CType(Me.m_privateObject.Invoke("GetHashCode", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("GetHashCode", paramTypes, paramValues),  _
             Integer)
-        Return returnValue
     End Function
 
     <ShadowingAttribute("Equals@1")> _
@@ -231,9 +226,8 @@ Public Class Tuple_Accessor(Of TA, TB, TC)
         End If
         Dim paramValues As Object() = New Object() {otherValue}
         
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("Equals", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
     #End Region
     

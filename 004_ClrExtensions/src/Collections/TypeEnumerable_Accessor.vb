@@ -70,7 +70,6 @@ Public Class TypeEnumerable_Accessor(Of T)
         Dim paramValues As Object() = New Object() {}
         
         Dim returnValue_SH As Object = Me.m_privateObject.Invoke("GetEnumerator", paramTypes, paramValues)
-        Dim returnValue As System.Collections.Generic.IEnumerator(Of T)
         
         Dim origType As Type = GetType(System.Collections.Generic.IEnumerator(Of T))
         ' Only a return type that is itself an accessor is wrapped through its AttachShadow. Any
@@ -84,8 +83,7 @@ Public Class TypeEnumerable_Accessor(Of T)
             returnValue_SH = attachMethod.Invoke(Nothing, returnParams)
         End If
     
-        returnValue = CType(returnValue_SH, System.Collections.Generic.IEnumerator(Of T))
-        Return returnValue
+        Return CType(returnValue_SH, System.Collections.Generic.IEnumerator(Of T))
                 
     End Function
 #End Region
@@ -166,9 +164,8 @@ Partial Public Class TypeEnumerator_Accessor(Of T)
         Dim paramTypes As Type() = New Type() {}
         Dim paramValues As Object() = New Object() {}
         
-        Dim returnValue As Boolean = CType(Me.m_privateObject.Invoke("MoveNext", paramTypes, paramValues),  _
+        Return CType(Me.m_privateObject.Invoke("MoveNext", paramTypes, paramValues),  _
             Boolean)
-        Return returnValue
     End Function
     
     <ShadowingAttribute("Reset@0")> _

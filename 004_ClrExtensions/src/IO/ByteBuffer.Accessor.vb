@@ -57,12 +57,10 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanRead")> _
     Public ReadOnly Property CanRead() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanRead@0")> Get
-            Dim dummyVariable As Boolean
             ' An upper bound of -1 gives zero-length arrays, which selects the parameterless
             ' overload.
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_CanRead", TypeArgs, Args), Boolean)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_CanRead", TypeArgs, Args), Boolean)
         End Get
     End Property
 
@@ -70,10 +68,8 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanSeek")> _
     Public ReadOnly Property CanSeek() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanSeek@0")> Get
-            Dim dummyVariable As Boolean
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_CanSeek", TypeArgs, Args), Boolean)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_CanSeek", TypeArgs, Args), Boolean)
         End Get
     End Property
 
@@ -81,10 +77,8 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanWrite")> _
     Public ReadOnly Property CanWrite() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanWrite@0")> Get
-            Dim dummyVariable As Boolean
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_CanWrite", TypeArgs, Args), Boolean)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_CanWrite", TypeArgs, Args), Boolean)
         End Get
     End Property
 
@@ -99,10 +93,8 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Length")> _
     Public ReadOnly Property Length() As Long
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Length@0")> Get
-            Dim dummyVariable As Long
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_Length", TypeArgs, Args), Long)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_Length", TypeArgs, Args), Long)
         End Get
     End Property
 
@@ -110,10 +102,8 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Position")> _
     Public Property Position() As Long
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_Position@0")> Get
-            Dim dummyVariable As Long
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_Position", TypeArgs, Args), Long)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_Position", TypeArgs, Args), Long)
         End Get
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("set_Position@1")> Set(ByVal value As Long)
             Dim TypeArgs(0) As System.Type, Args(0) As System.Object
@@ -126,7 +116,6 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Read@3")> _
     Public Function Read(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer) As Integer
-        Dim dummyVariable As Integer
         ' TypeArgs and Args are matched by position. Their order must follow the target's
         ' parameter list, or the wrong overload is chosen or none is found.
         Dim TypeArgs(2) As System.Type, Args(2) As System.Object
@@ -138,21 +127,18 @@ Public Class StreamProtector_Accessor
         Args(0) = buffer
         Args(1) = offset
         Args(2) = count
-        dummyVariable = CType(m_privateObject.Invoke("Read", TypeArgs, Args), Integer)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("Read", TypeArgs, Args), Integer)
     End Function
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("Seek@2")> _
     Public Function Seek(ByVal offset As Long, ByVal origin As System.IO.SeekOrigin) As Long
-        Dim dummyVariable As Long
         Dim TypeArgs(1) As System.Type, Args(1) As System.Object
         TypeArgs(0) = GetType(Long)
         TypeArgs(1) = GetType(System.IO.SeekOrigin)
         Args(0) = offset
         Args(1) = origin
-        dummyVariable = CType(m_privateObject.Invoke("Seek", TypeArgs, Args), Long)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("Seek", TypeArgs, Args), Long)
     End Function
 
 
@@ -180,7 +166,6 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("BeginRead@5")> _
     Public Function BeginRead(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
-        Dim dummyVariable As System.IAsyncResult
         Dim TypeArgs(4) As System.Type, Args(4) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
@@ -198,14 +183,12 @@ Public Class StreamProtector_Accessor
         Else
             Args(4) = state
         End If
-        dummyVariable = CType(m_privateObject.Invoke("BeginRead", TypeArgs, Args), System.IAsyncResult)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("BeginRead", TypeArgs, Args), System.IAsyncResult)
     End Function
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("BeginWrite@5")> _
     Public Function BeginWrite(ByVal buffer() As Byte, ByVal offset As Integer, ByVal count As Integer, ByVal callback As System.AsyncCallback, ByVal state As Object) As System.IAsyncResult
-        Dim dummyVariable As System.IAsyncResult
         Dim TypeArgs(4) As System.Type, Args(4) As System.Object
         TypeArgs(0) = GetType(Byte())
         TypeArgs(1) = GetType(Integer)
@@ -222,18 +205,15 @@ Public Class StreamProtector_Accessor
         Else
             Args(4) = state
         End If
-        dummyVariable = CType(m_privateObject.Invoke("BeginWrite", TypeArgs, Args), System.IAsyncResult)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("BeginWrite", TypeArgs, Args), System.IAsyncResult)
     End Function
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CanTimeout")> _
     Public ReadOnly Property CanTimeout() As Boolean
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_CanTimeout@0")> Get
-            Dim dummyVariable As Boolean
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_CanTimeout", TypeArgs, Args), Boolean)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_CanTimeout", TypeArgs, Args), Boolean)
         End Get
     End Property
 
@@ -247,23 +227,19 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("CreateObjRef@1")> _
     Public Function CreateObjRef(ByVal requestedType As System.Type) As System.Runtime.Remoting.ObjRef
-        Dim dummyVariable As System.Runtime.Remoting.ObjRef
         Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(System.Type)
         Args(0) = requestedType
-        dummyVariable = CType(m_privateObject.Invoke("CreateObjRef", TypeArgs, Args), System.Runtime.Remoting.ObjRef)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("CreateObjRef", TypeArgs, Args), System.Runtime.Remoting.ObjRef)
     End Function
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("EndRead@1")> _
     Public Function EndRead(ByVal asyncResult As System.IAsyncResult) As Integer
-        Dim dummyVariable As Integer
         Dim TypeArgs(0) As System.Type, Args(0) As System.Object
         TypeArgs(0) = GetType(System.IAsyncResult)
         Args(0) = asyncResult
-        dummyVariable = CType(m_privateObject.Invoke("EndRead", TypeArgs, Args), Integer)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("EndRead", TypeArgs, Args), Integer)
     End Function
 
 
@@ -278,20 +254,16 @@ Public Class StreamProtector_Accessor
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ReadByte@0")> _
     Public Function ReadByte() As Integer
-        Dim dummyVariable As Integer
         Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-        dummyVariable = CType(m_privateObject.Invoke("ReadByte", TypeArgs, Args), Integer)
-        Return dummyVariable
+        Return CType(m_privateObject.Invoke("ReadByte", TypeArgs, Args), Integer)
     End Function
 
 
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("ReadTimeout")> _
     Public Property ReadTimeout() As Integer
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_ReadTimeout@0")> Get
-            Dim dummyVariable As Integer
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_ReadTimeout", TypeArgs, Args), Integer)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_ReadTimeout", TypeArgs, Args), Integer)
         End Get
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("set_ReadTimeout@1")> Set(ByVal value As Integer)
             Dim TypeArgs(0) As System.Type, Args(0) As System.Object
@@ -314,10 +286,8 @@ Public Class StreamProtector_Accessor
     <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("WriteTimeout")> _
     Public Property WriteTimeout() As Integer
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("get_WriteTimeout@0")> Get
-            Dim dummyVariable As Integer
             Dim TypeArgs(-1) As System.Type, Args(-1) As System.Object
-            dummyVariable = CType(m_privateObject.Invoke("get_WriteTimeout", TypeArgs, Args), Integer)
-            Return dummyVariable
+            Return CType(m_privateObject.Invoke("get_WriteTimeout", TypeArgs, Args), Integer)
         End Get
         <Microsoft.VisualStudio.TestTools.UnitTesting.ShadowingAttribute("set_WriteTimeout@1")> Set(ByVal value As Integer)
             Dim TypeArgs(0) As System.Type, Args(0) As System.Object
