@@ -7,17 +7,17 @@ Public Module IOExention
             absUncName = absUncName.Substring(0, absUncName.Length - 1)
         End If
 
-        Dim MapDrive As New IWshRuntimeLibrary.IWshNetwork_Class
+        Dim network As New IWshRuntimeLibrary.IWshNetwork_Class
         Try
             ' Forces removal, also from the profile; failures such as an unmapped letter are
             ' ignored.
-            MapDrive.RemoveNetworkDrive(driveLetter, True, True)
+            network.RemoveNetworkDrive(driveLetter, True, True)
         Catch ex As System.Runtime.InteropServices.COMException
             ' ignore this 
         End Try
 
         ' True persists the mapping; omitted credentials use the current user's.
-        MapDrive.MapNetworkDrive(driveLetter, absUncName, True, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+        network.MapNetworkDrive(driveLetter, absUncName, True, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
     End Sub
 
 End Module
